@@ -19,14 +19,6 @@ Public Class FormsTests
     Private Sub RunProgram()
         Dim failure As Exception = Nothing
         Dim deadline As Date = Date.Now.AddSeconds(30)
-        Dim attempt As Action(Of Action) =
-            Sub(work)
-                Try
-                    work()
-                Catch ex As Exception
-                    failure = ex
-                End Try
-            End Sub
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
                 Sub()
@@ -39,7 +31,14 @@ Public Class FormsTests
                         ' Posted, as Mono's timer does not tick while its handler runs, and a step
                         ' may wait in a modal dialog's loop.
                         Dim current As Action(Of Form) = Steps.Dequeue().Value
-                        top.BeginInvoke(New Action(Sub() attempt(Sub() current(top))))
+                        top.BeginInvoke(New Action(
+                            Sub()
+                                Try
+                                    current(top)
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
+                            End Sub))
                     ElseIf Date.Now > deadline Then
                         failure = New TimeoutException("Still on top: " & top.GetType().Name)
                     End If
