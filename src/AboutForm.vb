@@ -23,10 +23,10 @@ Public Class AboutForm
         Label2.Text = ig
         Label3.Text = Resources.StringTable.GetString200() & R
         ' Background
-        Me.BackgroundImage = B.MainForm.C().B().Image
+        Me.BackgroundImage = MainForm.PictureBox1.Image
         ' Replaces the designer's 800 by 450 size.
-        Me.Width = B.MainForm.E().Width
-        Me.Height = B.MainForm.E().Height
+        Me.Width = MainForm.Width
+        Me.Height = MainForm.Height
     End Sub
 
     Private Sub Splash_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
@@ -58,7 +58,8 @@ Public Class AboutForm
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        B.MainForm.f().ShowDialog()
+        Dim ExitPrompt As New ExitPromptForm()
+        ExitPrompt.ShowDialog()
     End Sub
 
     ''' <summary>

@@ -1,4 +1,3 @@
-Imports AboutForms.B
 Imports AboutForms.Resources
 
 ''' <summary>
@@ -97,7 +96,7 @@ Public Class FormsTests
                 about.Close()
             End Sub
         OnTop(closeAbout)
-        OnTop(Of MainForm)(Sub(main) Raise(main.B(), "OnClick", EventArgs.Empty))
+        OnTop(Of MainForm)(Sub(main) Raise(main.PictureBox1, "OnClick", EventArgs.Empty))
         OnTop(closeAbout)
         CloseMainWindow()
         RunProgram()
@@ -117,7 +116,7 @@ Public Class FormsTests
                 Assert.StartsWith(StringTable.GetString197(), about.LabelC.Text)
                 Assert.Contains(CStr(Date.Now.Year), about.LabelC.Text)
                 Assert.EndsWith(StringTable.GetString198(), about.LabelC.Text)
-                Assert.Same(main.B().Image, about.BackgroundImage)
+                Assert.Same(main.PictureBox1.Image, about.BackgroundImage)
                 Assert.Equal(main.Size, about.Size)
             End Sub)
     End Sub
@@ -145,9 +144,9 @@ Public Class FormsTests
                 Assert.True(about.Visible)
                 Raise(about, "OnKeyDown", New KeyEventArgs(Keys.Escape))
             End Sub)
-        OnTop(Of MainForm)(Sub(main) Raise(main.B(), "OnClick", EventArgs.Empty))
+        OnTop(Of MainForm)(Sub(main) Raise(main.PictureBox1, "OnClick", EventArgs.Empty))
         OnTop(Of AboutForm)(Sub(about) Raise(about.Button5, "OnKeyDown", New KeyEventArgs(Keys.Escape)))
-        OnTop(Of MainForm)(Sub(main) Raise(main.B(), "OnClick", EventArgs.Empty))
+        OnTop(Of MainForm)(Sub(main) Raise(main.PictureBox1, "OnClick", EventArgs.Empty))
         OnTop(Of AboutForm)(Sub(about) Raise(about, "OnDoubleClick", EventArgs.Empty))
         CloseMainWindow()
         RunProgram()
