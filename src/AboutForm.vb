@@ -11,17 +11,17 @@ Public Class AboutForm
 
         ' Str puts a space before a non-negative number, e.g. Str(7) gives " 7"; the check below
         ' drops a matching first character.
-        t = Strings.Right(Str(Date.Now.Year), Len(Str(Date.Now.Year)))
+        YearText = Strings.Right(Str(Date.Now.Year), Len(Str(Date.Now.Year)))
         ' Right space fix 
-        If Strings.Left(t, 1) = Resources.StringTable.GetString109() Then
-            t = Strings.Right(t, Len(t) - 1)
+        If Strings.Left(YearText, 1) = Resources.StringTable.GetString109() Then
+            YearText = Strings.Right(YearText, Len(YearText) - 1)
         End If
-        LabelC.Text = Resources.StringTable.GetString197() & t & Resources.StringTable.GetString198()
+        LabelC.Text = Resources.StringTable.GetString197() & YearText & Resources.StringTable.GetString198()
         Dim FO As String = System.Reflection.Assembly.GetExecutingAssembly().Location
         Dim FVI As FileVersionInfo = FileVersionInfo.GetVersionInfo(FO)
         Label1.Text = Resources.StringTable.GetString199() & FVI.FileVersion()
-        Label2.Text = ig
-        Label3.Text = Resources.StringTable.GetString200() & R
+        Label2.Text = Application.ProductName
+        Label3.Text = Resources.StringTable.GetString200() & Environment.Version.ToString()
         ' Background
         Me.BackgroundImage = MainForm.PictureBox1.Image
         ' Replaces the designer's 800 by 450 size.

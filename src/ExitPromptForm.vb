@@ -1,16 +1,16 @@
 Public Class ExitPromptForm
     Private Sub Splash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        t = Strings.Right(Str(Date.Now.Year), Len(Str(Date.Now.Year)))
+        YearText = Strings.Right(Str(Date.Now.Year), Len(Str(Date.Now.Year)))
         ' Right space fix 
-        If Strings.Left(t, 1) = Resources.StringTable.GetString109() Then
-            t = Strings.Right(t, Len(t) - 1)
+        If Strings.Left(YearText, 1) = Resources.StringTable.GetString109() Then
+            YearText = Strings.Right(YearText, Len(YearText) - 1)
         End If
 
 
-        t = Resources.StringTable.GetString208() & t & Resources.StringTable.GetString198()
+        YearText = Resources.StringTable.GetString208() & YearText & Resources.StringTable.GetString198()
 
 
-        Dim CA As String = Resources.StringTable.GetString028() & t & Resources.StringTable.GetString209()
+        Dim CA As String = Resources.StringTable.GetString028() & YearText & Resources.StringTable.GetString209()
 
         Label1.Text = CA
 
