@@ -7,7 +7,7 @@ Public Class AboutForm
     Public DragStartCursorPosition
 
 
-    Private Sub Splash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AboutForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Str puts a space before a non-negative number, e.g. Str(7) gives " 7"; the check below
         ' drops a matching first character.
@@ -29,7 +29,7 @@ Public Class AboutForm
         Me.Height = MainForm.Height
     End Sub
 
-    Private Sub Splash_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub AboutForm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             DragStartFormLocation = Me.Location()
             ' Both points are screen coordinates, since client coordinates shift as the form
@@ -38,20 +38,20 @@ Public Class AboutForm
         End If
     End Sub
 
-    Private Sub Splash_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub AboutForm_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            Dim OnMove As Point = Me.PointToScreen(New Point(e.X, e.Y))
+            Dim CursorPosition As Point = Me.PointToScreen(New Point(e.X, e.Y))
             ' E.g. form at (100, 50), press at (300, 200), cursor now at (310, 195) gives (110,
             ' 45).
-            Me.Location = New Point(DragStartFormLocation.X + OnMove.X - DragStartCursorPosition.X, DragStartFormLocation.Y + OnMove.Y - DragStartCursorPosition.Y)
+            Me.Location = New Point(DragStartFormLocation.X + CursorPosition.X - DragStartCursorPosition.X, DragStartFormLocation.Y + CursorPosition.Y - DragStartCursorPosition.Y)
         End If
     End Sub
 
-    Private Sub Splash_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DoubleClick
+    Private Sub AboutForm_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DoubleClick
         Me.Close()
     End Sub
 
-    Private Sub Splash_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub AboutForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

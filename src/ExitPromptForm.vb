@@ -1,5 +1,5 @@
 Public Class ExitPromptForm
-    Private Sub Splash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ExitPromptForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         YearText = Strings.Right(Str(Date.Now.Year), Len(Str(Date.Now.Year)))
         ' Right space fix 
         If Strings.Left(YearText, 1) = Resources.StringTable.GetString109() Then
