@@ -17,8 +17,7 @@ Public Class AboutForm
             YearText = Strings.Right(YearText, Len(YearText) - 1)
         End If
         LabelC.Text = Resources.StringTable.GetString197() & YearText & Resources.StringTable.GetString198()
-        Dim FO As String = System.Reflection.Assembly.GetExecutingAssembly().Location
-        Dim FVI As FileVersionInfo = FileVersionInfo.GetVersionInfo(FO)
+        Dim FVI As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location)
         Label1.Text = Resources.StringTable.GetString199() & FVI.FileVersion()
         Label2.Text = Application.ProductName
         Label3.Text = Resources.StringTable.GetString200() & Environment.Version.ToString()

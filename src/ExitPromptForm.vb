@@ -10,9 +10,7 @@ Public Class ExitPromptForm
         YearText = Resources.StringTable.GetString208() & YearText & Resources.StringTable.GetString198()
 
 
-        Dim CA As String = Resources.StringTable.GetString028() & YearText & Resources.StringTable.GetString209()
-
-        Label1.Text = CA
+        Label1.Text = Resources.StringTable.GetString028() & YearText & Resources.StringTable.GetString209()
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
